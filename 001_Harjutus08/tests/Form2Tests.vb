@@ -1,0 +1,90 @@
+Public Class Form2Tests
+
+    Private Shared Function Open() As Form2
+        Dim form As New Form2
+        form.Show()
+        Return form
+    End Function
+
+    Private Shared Sub Press(button As Button, times As Integer)
+        For i = 1 To times
+            button.PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DriveATripToTheEnd()
+        Using form = Open()
+            form.TextBox1.Text = "1"
+            form.Button1.PerformClick()
+            Assert.False(form.Button1.Enabled)
+            Assert.True(form.Button2.Enabled And form.Button3.Enabled And form.Timer1.Enabled)
+
+            Press(form.Button3, 12)
+            Ui.Raise(form.Timer1, "OnTick", EventArgs.Empty)
+            Assert.Equal(0.1.ToString("0.0"), form.Label3.Text)
+            Assert.Equal(CInt(0.1 * (form.Panel1.Width - form.PictureBox1.Width)), form.PictureBox1.Left)
+
+            Dim messages = Ui.Messages(
+                Sub()
+                    For i = 1 To 20
+                        If form.Timer1.Enabled Then Ui.Raise(form.Timer1, "OnTick", EventArgs.Empty)
+                    Next
+                End Sub)
+            Assert.Equal({"Kohal"}, messages)
+            Assert.False(form.Timer1.Enabled)
+            Assert.Equal(1.0.ToString("0.0"), form.Label3.Text)
+            Assert.Equal(form.Panel1.Width - form.PictureBox1.Width, form.PictureBox1.Left)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SpeedingUpPast90BlinksTheWarningLight()
+        Using form = Open()
+            form.TextBox1.Text = "100"
+            form.Button1.PerformClick()
+            Press(form.Button3, 18)
+            Assert.Equal("90", form.Label2.Text)
+            Assert.False(form.Timer2.Enabled)
+
+            form.Button3.PerformClick()
+            Assert.Equal("95", form.Label2.Text)
+            Assert.True(form.Timer2.Enabled)
+            Ui.Raise(form.Timer2, "OnTick", EventArgs.Empty)
+            Assert.True(form.PictureBox2.Visible)
+            Ui.Raise(form.Timer2, "OnTick", EventArgs.Empty)
+            Assert.False(form.PictureBox2.Visible)
+            Assert.True(form.Timer2.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BrakingTo90PutsTheLightOut()
+        Using form = Open()
+            form.TextBox1.Text = "100"
+            form.Button1.PerformClick()
+            Press(form.Button3, 19)
+            Ui.Raise(form.Timer2, "OnTick", EventArgs.Empty)
+            Assert.True(form.PictureBox2.Visible)
+
+            form.Button2.PerformClick()
+            Assert.Equal("85", form.Label2.Text)
+            Ui.Raise(form.Timer2, "OnTick", EventArgs.Empty)
+            Assert.False(form.PictureBox2.Visible)
+            Assert.False(form.Timer2.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SpeedNeverFallsBelowZero()
+        Using form = Open()
+            form.TextBox1.Text = "100"
+            form.Button1.PerformClick()
+            form.Button3.PerformClick()
+            form.Button2.PerformClick()
+            Assert.Equal("0", form.Label2.Text)
+            form.Button2.PerformClick()
+            Assert.Equal("0", form.Label2.Text)
+        End Using
+    End Sub
+End Class
