@@ -21,16 +21,17 @@ Public Class Form2Tests
             Assert.True(form.Button2.Enabled And form.Button3.Enabled And form.Timer1.Enabled)
 
             Press(form.Button3, 12)
-            Ui.Raise(form.Timer1, "OnTick", EventArgs.Empty)
-            Assert.Equal(0.1.ToString("0.0"), form.Label3.Text)
-            Assert.Equal(CInt(0.1 * (form.Panel1.Width - form.PictureBox1.Width)), form.PictureBox1.Left)
-
+            Dim first As String = Nothing, left As Integer
             Dim messages = Ui.Messages(
                 Sub()
                     For i = 1 To 20
                         If form.Timer1.Enabled Then Ui.Raise(form.Timer1, "OnTick", EventArgs.Empty)
+                        If i = 1 Then first = form.Label3.Text : left = form.PictureBox1.Left
                     Next
                 End Sub)
+            ' At 60 a tick covers 0.1 of the 1 km.
+            Assert.Equal(0.1.ToString("0.0"), first)
+            Assert.Equal(CInt(0.1 * (form.Panel1.Width - form.PictureBox1.Width)), left)
             Assert.Equal({"Kohal"}, messages)
             Assert.False(form.Timer1.Enabled)
             Assert.Equal(1.0.ToString("0.0"), form.Label3.Text)
@@ -63,12 +64,12 @@ Public Class Form2Tests
         Using form = Open()
             form.TextBox1.Text = "100"
             form.Button1.PerformClick()
-            Press(form.Button3, 19)
+            Press(form.Button3, 20)
             Ui.Raise(form.Timer2, "OnTick", EventArgs.Empty)
             Assert.True(form.PictureBox2.Visible)
 
             form.Button2.PerformClick()
-            Assert.Equal("85", form.Label2.Text)
+            Assert.Equal("90", form.Label2.Text)
             Ui.Raise(form.Timer2, "OnTick", EventArgs.Empty)
             Assert.False(form.PictureBox2.Visible)
             Assert.False(form.Timer2.Enabled)
