@@ -1,8 +1,11 @@
 Public Class Form2Tests
 
-    Private Shared Function Open() As Form2
+    ' Opens TEEKOND, types the distance and presses OK.
+    Private Shared Function Start(distance As String) As Form2
         Dim form As New Form2
         form.Show()
+        form.TextBox1.Text = distance
+        form.Button1.PerformClick()
         Return form
     End Function
 
@@ -14,9 +17,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub DriveATripToTheEnd()
-        Using form = Open()
-            form.TextBox1.Text = "1"
-            form.Button1.PerformClick()
+        Using form = Start("1")
             Assert.False(form.Button1.Enabled)
             Assert.True(form.Button2.Enabled And form.Button3.Enabled And form.Timer1.Enabled)
 
@@ -41,9 +42,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub SpeedingUpPast90BlinksTheWarningLight()
-        Using form = Open()
-            form.TextBox1.Text = "100"
-            form.Button1.PerformClick()
+        Using form = Start("100")
             Press(form.Button3, 18)
             Assert.Equal("90", form.Label2.Text)
             Assert.False(form.Timer2.Enabled)
@@ -61,9 +60,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub BrakingTo90PutsTheLightOut()
-        Using form = Open()
-            form.TextBox1.Text = "100"
-            form.Button1.PerformClick()
+        Using form = Start("100")
             Press(form.Button3, 20)
             Ui.Raise(form.Timer2, "OnTick", EventArgs.Empty)
             Assert.True(form.PictureBox2.Visible)
@@ -78,9 +75,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub SpeedNeverFallsBelowZero()
-        Using form = Open()
-            form.TextBox1.Text = "100"
-            form.Button1.PerformClick()
+        Using form = Start("100")
             form.Button3.PerformClick()
             form.Button2.PerformClick()
             Assert.Equal("0", form.Label2.Text)
