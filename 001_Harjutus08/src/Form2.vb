@@ -6,6 +6,11 @@ Public Class Form2
 
     Private Sub Button1_Click(sender As System.Object, _
                               e As System.EventArgs) Handles Button1.Click
+        ' A distance that is no number, or not above zero, is never arrived at.
+        If Not IsNumeric(TextBox1.Text) OrElse CSng(TextBox1.Text) <= 0 Then
+            MessageBox.Show("Vale vahemaa", "Teade")
+            Exit Sub
+        End If
         Button1.Enabled = False
         Button2.Enabled = True
         Button3.Enabled = True

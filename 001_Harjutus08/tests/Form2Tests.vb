@@ -41,6 +41,18 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
+    Public Sub DistanceThatIsNoNumberOrZeroIsRefused()
+        For Each distance In {"", "0"}
+            Dim form As Form2 = Nothing
+            Assert.Equal({"Vale vahemaa"}, Ui.Messages(Sub() form = Start(distance)))
+            Using form
+                Assert.True(form.Button1.Enabled)
+                Assert.False(form.Timer1.Enabled)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SpeedingUpPast90BlinksTheWarningLight()
         Using form = Start("100")
             Press(form.Button3, 18)
