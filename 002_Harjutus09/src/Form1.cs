@@ -66,12 +66,22 @@ namespace Harjutus09
         private void Button3_Click(object sender, EventArgs e)
         {
             float Intress;
+            if (!Versioned.IsNumeric(TextBox3.Text) | !Versioned.IsNumeric(TextBox4.Text) | !Versioned.IsNumeric(TextBox6.Text))
+            {
+                Interaction.MsgBox("Vale arv");
+                return;
+            }
             float Hind = Conversions.ToSingle(TextBox3.Text);
             float Kasiraha = Conversions.ToSingle(TextBox4.Text);
             int Kuuekordi = 0;
-            // A non-numeric payment count leaves Kuuekordi at 0.
+            // A non-numeric payment count leaves Kuuekordi at 0, and Rate needs at least one payment.
             if (Versioned.IsNumeric(TextBox5.Text)) Kuuekordi = Conversions.ToInteger(TextBox5.Text);
             float Kuumakse = Conversions.ToSingle(TextBox6.Text);
+            if (Kuuekordi < 1)
+            {
+                Interaction.MsgBox("Vale arv");
+                return;
+            }
             // Rate returns the rate per period (here per month). The payment is negative because
             // it is paid out, and the amount financed is the price minus the down payment. The
             // result is multiplied by 12 and 100 to give a yearly percentage.
@@ -96,15 +106,16 @@ namespace Harjutus09
         {
             Aeg = DateAndTime.DateAdd(DateInterval.Minute, 1, Aeg);
             Label19.Text = Strings.Format(Aeg, "HH:mm");
-            if (DateTime.Compare(Aeg, Loojang) == 0)
+            // Only the time of day counts: past midnight the clock's date moves on.
+            if (TimeSpan.Compare(Aeg.TimeOfDay, Loojang.TimeOfDay) == 0)
                 Timer2.Start();
         }
 
         private void TextBox7_TextChanged(object sender, EventArgs e)
         {
-            // Five characters matches an "HH:mm" entry. The box is then disabled so the sunset
-            // time stays fixed while the clock runs.
-            if (Strings.Len(TextBox7.Text) == 5)
+            // Five characters that make a time match an "HH:mm" entry. The box is then disabled so
+            // the sunset time stays fixed while the clock runs.
+            if (Strings.Len(TextBox7.Text) == 5 & Information.IsDate(TextBox7.Text))
             {
                 TextBox7.Enabled = false;
                 Loojang = Conversions.ToDate(TextBox7.Text);

@@ -98,6 +98,23 @@ namespace Harjutus09
         }
 
         [Fact]
+        public void YearlyInterestWantsNumbersAndAPayment()
+        {
+            using (var form = Open())
+            {
+                form.TextBox3.Text = "1500";
+                form.TextBox4.Text = "500";
+                form.TextBox6.Text = "100";
+                form.TextBox5.Text = "";
+                Assert.Equal(new[] { "Vale arv" }, Ui.Messages(form.Button3.PerformClick));
+                form.TextBox5.Text = "12";
+                form.TextBox4.Text = "";
+                Assert.Equal(new[] { "Vale arv" }, Ui.Messages(form.Button3.PerformClick));
+                Assert.Equal("", form.Label16.Text);
+            }
+        }
+
+        [Fact]
         public void SunsetDarkensTheSkyToBlack()
         {
             string start = DateTime.Now.ToString("HH:mm");
@@ -124,6 +141,36 @@ namespace Harjutus09
                 Assert.False(form.Timer2.Enabled);
                 Assert.Equal(Color.Black.ToArgb(), form.BackColor.ToArgb());
                 Assert.Equal(new[] { "0", "0", "0" }, new[] { form.Label20.Text, form.Label21.Text, form.Label22.Text });
+            }
+        }
+
+        [Fact]
+        public void SunsetBeforeTheStartTimeComesAfterMidnight()
+        {
+            using (var form = Open())
+            {
+                DateTime loojang = DateTime.ParseExact(form.Label19.Text, "HH:mm", null).AddMinutes(-1);
+                form.TextBox7.Text = loojang.ToString("HH:mm");
+                for (int i = 0; i < 1438; i++)
+                    Ui.Raise(form.Timer1, "OnTick", EventArgs.Empty);
+                Assert.False(form.Timer2.Enabled);
+                Ui.Raise(form.Timer1, "OnTick", EventArgs.Empty);
+                Assert.Equal(loojang.ToString("HH:mm"), form.Label19.Text);
+                Assert.True(form.Timer2.Enabled);
+            }
+        }
+
+        [Fact]
+        public void SunsetThatIsNoTimeLeavesTheBoxOpen()
+        {
+            using (var form = Open())
+            {
+                form.TextBox7.Text = "ab:cd";
+                Assert.True(form.TextBox7.Enabled);
+                Assert.False(form.Timer1.Enabled);
+                form.TextBox7.Text = "21:30";
+                Assert.False(form.TextBox7.Enabled);
+                Assert.True(form.Timer1.Enabled);
             }
         }
     }
