@@ -28,6 +28,9 @@ Public Class Form1
         Try
             Lugeja = New IO.StreamReader("Tunniplaan.txt")
         Catch ex As Exception
+            For Each MyDocument In Aknad
+                MyDocument.Close()
+            Next
             MessageBox.Show("Faili avamine ebaõnnestus", "Viga", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
@@ -54,6 +57,7 @@ Public Class Form1
             Next
 
         Loop
+        Lugeja.Close()
 
         ' Disabling stops a second click from adding five more day windows.
         LoeTunniplaanToolStripMenuItem.Enabled = False

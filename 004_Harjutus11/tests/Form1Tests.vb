@@ -67,8 +67,8 @@ Public Class Form1Tests
         Dim messages As New List(Of String)
         Using form = Read(NewFolder(), messages)
             Assert.Equal({"Faili avamine ebaõnnestus"}, messages)
-            Assert.Equal(5, Days(form).Count)
-            Assert.All(Days(form), Sub(d) Assert.Empty(d.ListBox1.Items))
+            Assert.Empty(Days(form))
+            Assert.True(form.LoeTunniplaanToolStripMenuItem.Enabled)
         End Using
     End Sub
 
