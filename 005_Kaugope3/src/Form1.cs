@@ -34,6 +34,11 @@ namespace Kaugope3
 		{
 			DateTime A;
 			DateTime T;
+			if (! Information.IsNumeric(ComboBox1.Text) | ! Information.IsNumeric(ComboBox2.Text))
+			{
+				Interaction.MsgBox("Vale kellaaeg");
+				return;
+			}
 			T = DateAndTime.TimeSerial(Conversions.ToInteger(ComboBox1.Text), Conversions.ToInteger(ComboBox2.Text), 0);
 			
 			if (Information.IsDate(TextBox3.Text))
@@ -106,6 +111,11 @@ namespace Kaugope3
 				S = TextBox4.Text;
 				Interaction.MsgBox("Len=" + Conversions.ToString(Strings.Len(S)));
 				I = Strings.InStr(S, "-", CompareMethod.Binary);
+				if (I == 0)
+				{
+					Interaction.MsgBox("Puudub sidekriips");
+					return;
+				}
 				Interaction.MsgBox("Õppekorpus " + Strings.Mid(S, 1, I - 1));
 				Interaction.MsgBox("Auditoorium " + Strings.Mid(S, I + 1));
 		}
@@ -126,9 +136,15 @@ namespace Kaugope3
 		private void Button6_Click(object sender, EventArgs e)
 		{
 			
-				int S, I, N;
+				int S, N;
+				double I;
+				if (! Information.IsNumeric(TextBox5.Text) | ! Information.IsNumeric(TextBox6.Text) | ! Information.IsNumeric(TextBox7.Text))
+				{
+					Interaction.MsgBox("Vale arv");
+					return;
+				}
 				S = Conversions.ToInteger(TextBox5.Text);
-				I = Conversions.ToInteger(TextBox6.Text);
+				I = Conversions.ToDouble(TextBox6.Text);
 				N = Conversions.ToInteger(TextBox7.Text);
 				
 				TextBox8.Text = Conversions.ToString(- Financial.Pmt(I / 100.0 / 12, N * 12, S, 0, DueDate.EndOfPeriod));

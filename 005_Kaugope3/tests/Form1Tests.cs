@@ -98,6 +98,8 @@ namespace Kaugope3
             {
                 form.TextBox4.Text = "ICT-A121";
                 Assert.Equal(new[] { "Len=8", "Õppekorpus ICT", "Auditoorium A121" }, Ui.Messages(form.Button4.PerformClick));
+                form.TextBox4.Text = "ICT";
+                Assert.Equal(new[] { "Len=3", "Puudub sidekriips" }, Ui.Messages(form.Button4.PerformClick));
             }
         }
 
@@ -124,6 +126,9 @@ namespace Kaugope3
                 form.TextBox7.Text = "1";
                 form.Button6.PerformClick();
                 Assert.Equal(888.49, double.Parse(form.TextBox8.Text), 2);
+                form.TextBox6.Text = (4.5).ToString();
+                form.Button6.PerformClick();
+                Assert.Equal(853.79, double.Parse(form.TextBox8.Text), 2);
             }
         }
 
