@@ -20,7 +20,7 @@ Public Class Form2
 
     Private Sub Button3_Click(sender As System.Object, _
                               e As System.EventArgs) Handles Button3.Click
-        Kiirus = Kiirus + 5
+        Kiirus = Kiirus + Moju
         Label2.Text = CStr(Kiirus)
         If Kiirus > 90 Then Timer2.Start()
     End Sub
