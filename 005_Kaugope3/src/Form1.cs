@@ -66,7 +66,7 @@ namespace Kaugope3
 			{
 				ComboBox2.Items.Add(Strings.Format(i, "00"));
 			}
-			i = (int) DateAndTime.DateDiff(DateInterval.Day, DateAndTime.Now, Jaanuar1, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1);
+			i = (int) DateAndTime.DateDiff(DateInterval.Day, DateAndTime.Now, Jaanuar1);
 			
 			Label5.Text = Conversions.ToString(i);
 			Label9.Text = Conversions.ToString(DateAndTime.TimeOfDay);
@@ -86,7 +86,7 @@ namespace Kaugope3
 			DateTime T0;
 			T0 = DateAndTime.TimeSerial(23, 59, 59);
 			
-			Tsek = (int) (DateAndTime.DateDiff(DateInterval.Second, DateAndTime.TimeOfDay, T0, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) + 1);
+			Tsek = (int) (DateAndTime.DateDiff(DateInterval.Second, DateAndTime.TimeOfDay, T0) + 1);
 			T = DateAndTime.TimeSerial(0, 0, Tsek);
 			
 			Label6.Text = Conversions.ToString(T.Hour);
@@ -124,7 +124,7 @@ namespace Kaugope3
 		{
 			
 				Button5.Text = Conversions.ToString(Conversion.Int(VBMath.Rnd() * 5) + 1);
-				Button5.Left = (int) Math.Round((double) ((Single) (VBMath.Rnd() * (this.ClientSize.Width - Button5.Width))));
+				Button5.Left = (int) Math.Round(VBMath.Rnd() * (this.ClientSize.Width - Button5.Width));
 		}
 
 
